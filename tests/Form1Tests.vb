@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Drives Form1 as AppMain starts it, against the Customers table that .ci/run loads; each test
-''' loads the schema and its sample customers again first.
+''' loads the schema and its sample customers again before and after, so that the program starts on them.
 ''' </summary>
 Public Class Form1Tests
     Implements IDisposable
@@ -9,13 +9,18 @@ Public Class Form1Tests
     Private ReadOnly _forms As New List(Of Form)()
 
     Public Sub New()
-        Execute(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Customers.sql")))
+        LoadSampleCustomers()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form In _forms
             form.Dispose()
         Next
+        LoadSampleCustomers()
+    End Sub
+
+    Private Sub LoadSampleCustomers()
+        Execute(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Customers.sql")))
     End Sub
 
     Private Sub Execute(ByVal sql As String, ByVal ParamArray parameters() As NpgsqlParameter)
