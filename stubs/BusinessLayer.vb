@@ -48,6 +48,7 @@ Namespace Business
             Dim table As New DataTable()
             _adapter = New NpgsqlDataAdapter(sql, Data.DataLayer.ConnectionString)
             _adapter.MissingSchemaAction = MissingSchemaAction.AddWithKey
+            ' The builder gives the adapter the insert, update and delete commands that Save uses.
             Dim builder As New NpgsqlCommandBuilder(_adapter)
             _adapter.Fill(table)
             CurrentDataTable = table
